@@ -1,0 +1,4 @@
+Partial Class RBill4Bribero
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

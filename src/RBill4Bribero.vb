@@ -1,0 +1,43 @@
+Imports Fennoren.UtlStr
+Imports Fennoren.UtlCls
+Imports System.Data.OleDb
+Imports DevExpress.XtraReports.UI
+Imports DevExpress.XtraPrinting
+Imports System.Drawing.Printing
+Imports System.data
+Partial Public Class RBill4Bribero
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Private Sub cellRate_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles cellRate.PrintOnPage
+        Try
+            ' Val reads only the leading number and gives 0 for empty or non-numeric text, so
+            ' "0.00" and text like "abc" are blanked, while "12abc" prints unchanged.
+            If Val(CType(cellRate, DevExpress.XtraReports.UI.XRControl).Text) = 0 Then
+                CType(cellRate, DevExpress.XtraReports.UI.XRControl).Text = ""
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub cellAmount_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles cellAmount.PrintOnPage
+        Try
+            ' Same zero test as the rate cell; a zero amount prints blank.
+            If Val(CType(cellAmount, DevExpress.XtraReports.UI.XRControl).Text) = 0 Then
+                CType(cellAmount, DevExpress.XtraReports.UI.XRControl).Text = ""
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub cellNo_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles cellNo.PrintOnPage
+        Try
+            ' Any period qualifies, so "3." or "1.2.3" also align right; other text keeps its
+            ' designed alignment.
+            If CType(cellNo, DevExpress.XtraReports.UI.XRControl).Text.Contains(".") = True Then
+                CType(cellNo, DevExpress.XtraReports.UI.XRControl).TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+End Class
