@@ -362,23 +362,23 @@ Public Class Bribero
 
             ' Product cells are bound column by column. Rate, discount and rate text use the
             ' report precision format.
-            BillObj.cellNo.DataBindings.Add("Text", ds, "Products.SNo")
-            BillObj.cellProductName.DataBindings.Add("Text", ds, "Products.ProductName")
-            BillObj.cellBatchDesc.DataBindings.Add("Text", ds, "Products.BatchDescription")
-            BillObj.cellQty.DataBindings.Add("Text", ds, "Products.Quantity")
-            BillObj.cellRate.DataBindings.Add("Text", ds, "Products.Price", ReportPrecision)
-            BillObj.cellProdDisc.DataBindings.Add("Text", ds, "Products.PDiscountAmt", ReportPrecision)
+            BillObj.cellNo.DataBindings.Add("Text", ds, "Product.SNo")
+            BillObj.cellProductName.DataBindings.Add("Text", ds, "Product.ProductName")
+            BillObj.cellBatchDesc.DataBindings.Add("Text", ds, "Product.BatchDescription")
+            BillObj.cellQty.DataBindings.Add("Text", ds, "Product.Quantity")
+            BillObj.cellRate.DataBindings.Add("Text", ds, "Product.Price", ReportPrecision)
+            BillObj.cellProdDisc.DataBindings.Add("Text", ds, "Product.PDiscountAmt", ReportPrecision)
 
             ' The option value "1" prints the tax symbol in the rate column. Any other value
             ' prints the rate using the report precision.
             useTaxSymbol = Helper.GetOptionValue4ParamKey("UseTaxSymbol", StoreCode, Con, Nothing)
             If useTaxSymbol = "1" Then
-                BillObj.cellVATDesc.DataBindings.Add("Text", ds, "Products.TaxSymbol")
+                BillObj.cellVATDesc.DataBindings.Add("Text", ds, "Product.TaxSymbol")
             Else
-                BillObj.cellVATDesc.DataBindings.Add("Text", ds, "Products.Tax", ReportPrecision)
+                BillObj.cellVATDesc.DataBindings.Add("Text", ds, "Product.Tax", ReportPrecision)
             End If
-            BillObj.cellVATAmt.DataBindings.Add("Text", ds, "Products.TaxAmount")
-            BillObj.cellAmount.DataBindings.Add("Text", ds, "Products.GrossAmount")
+            BillObj.cellVATAmt.DataBindings.Add("Text", ds, "Product.TaxAmount")
+            BillObj.cellAmount.DataBindings.Add("Text", ds, "Product.GrossAmount")
 
             For Each dv In ds.Tables(0).Rows
                 GrossAmt = GrossAmt + Val(dv("AmountWithOutProductDisc"))
