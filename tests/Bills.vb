@@ -3,6 +3,9 @@ Friend Module Bills
 
     Friend ReadOnly BillDate As New DateTime(2026, 12, 1)
 
+    ' A padding row of the 17-line item grid: nine empty cells.
+    Friend Const BlankRow As String = " |  |  |  |  |  |  |  | "
+
     ' Runs one statement whose values are @p0, @p1, ...
     Friend Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
         Using con As DbConnection = Helper.GetConnection()

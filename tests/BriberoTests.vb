@@ -27,6 +27,50 @@ Public Class BriberoTests
         Assert.Contains("1.2 | Picks |  | 1 | 4.89 | 12.50 | 0.61 | 0.00 | 5.50", lines)
         Assert.Contains("Net Amount               | 125180.5000", lines)
         Assert.Contains("Amount Chargeable (in words) : -Rupees One Lakh Twenty Five Thousand One Hundred Eighty and Paise Fifty Only", lines)
+        Assert.Contains("TERMS & CONDITIONS", lines)
+        Assert.Equal(14, lines.Count(Function(line) line = BlankRow))
+    End Sub
+
+    <Fact>
+    Public Sub PrintsWalkInBillWithHeadersNameAndNoAddress()
+        AddBill(1, 102, customerName:="Walk-in Buyer", billAmount:=105)
+        AddLine(1, 102, 1, True, "Capo", 100, 5, "A")
+
+        Dim lines() As String = Export(Print(1, 102))
+
+        Assert.Equal({"Walk-in Buyer", "", "", ""}, lines.SkipWhile(Function(line) line <> "Walk-in Buyer").Take(4))
+    End Sub
+
+    <Fact>
+    Public Sub PrintsTaxReturn()
+        AddBill(1, 103, transId:=2, billAmount:=105)
+        AddLine(1, 103, 1, True, "Capo", 100, 5, "A")
+
+        Dim lines() As String = Export(Print(1, 103))
+
+        Assert.Contains("Tax Return", lines)
+        Assert.Contains("Return No | SC103", lines)
+        Assert.Contains("Return Date | 01-12-2026", lines)
+    End Sub
+
+    <Fact>
+    Public Sub PrintsZeroRateAndAmountBlankAndSubLineSerialRight()
+        AddBill(1, 104, billAmount:=105)
+        AddLine(1, 104, 1, True, "Capo", 100, 5, "A")
+        AddLine(1, 104, 2, False, "Free Picks", 0)
+
+        Dim report As RBill4Bribero = Print(1, 104)
+        Dim lines() As String = Export(report)
+
+        Assert.Contains("1.1 | Free Picks |  | 1 |  | 0.00 | 0.00 | 0.00 | ", lines)
+        Assert.Equal(TextAlignment.MiddleRight, report.cellNo.TextAlignment)
+    End Sub
+
+    <Fact>
+    Public Sub MissingBillRaisesApplicationException()
+        Dim ex As ApplicationException = Assert.Throws(Of ApplicationException)(Function() Print(1, 999))
+
+        Assert.Equal("No such bill - ssp_BillCopyHeader4Print", ex.Message)
     End Sub
 
 End Class

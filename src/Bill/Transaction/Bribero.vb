@@ -187,7 +187,7 @@ Public Class Bribero
                 billCopyDetailXMLObj = New XmlDocument
                 billCopyDetailXMLObj.LoadXml(billCopyDetailXML)
             Else
-                Throw New ApplicationException(billCopyHeaderXML + " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(billCopyDetailXML + " - ssp_BillCopyDetail4Print")
             End If
             If StoreCode <> 0 Then
                 StoreDetailsXml = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
@@ -195,7 +195,7 @@ Public Class Bribero
                     StoreDetailsObj = New XmlDocument
                     StoreDetailsObj.LoadXml(StoreDetailsXml)
                 Else
-                    Throw New ApplicationException(billCopyHeaderXML + " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(StoreDetailsXml + " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
             StoreDetailsNode = StoreDetailsObj.DocumentElement.SelectSingleNode("//StoreDetails/Store")
@@ -209,7 +209,7 @@ Public Class Bribero
                     custDetailsObj = New XmlDocument
                     custDetailsObj.LoadXml(custDetailsXml)
                 Else
-                    Throw New ApplicationException(billCopyHeaderXML + " - ssp_GetCustomerDetails4PrintOut")
+                    Throw New ApplicationException(custDetailsXml + " - ssp_GetCustomerDetails4PrintOut")
                 End If
                 custNode = custDetailsObj.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
 
@@ -624,7 +624,7 @@ Public Class Bribero
             BillObj.lblFooter1.Text = "Remarks:" & vbCrLf
             BillObj.lblFooter1.Text &= "Being sales made against invoice no : " & invText
             BillObj.lblFooter2.Text = "TERMS & CONDITIONS" & vbCrLf
-            BillObj.lblFooter2.Text = "1, Goods once sold will not be taken back or exchanged" & vbCrLf
+            BillObj.lblFooter2.Text &= "1, Goods once sold will not be taken back or exchanged" & vbCrLf
             BillObj.lblFooter2.Text &= "2, In case goods are returned with authorisation, such goods will be taken back only if they have not been removed from the original packing" & vbCrLf
             BillObj.lblFooter2.Text &= "3, Bill along with waranty card is required for servicing" & vbCrLf
             BillObj.lblFooter2.Text &= "4, Terms & conditions of waranty or as per waranty card" & vbCrLf
