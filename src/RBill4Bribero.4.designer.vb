@@ -1,6 +1,0 @@
-Imports DevExpress.XtraReports.UI
-
-Partial Class RBill4Bribero
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
