@@ -34,13 +34,13 @@ CREATE TABLE Customer (
     DLNumber text NOT NULL DEFAULT ''
 );
 
--- CustomerCode 0 is a walk-in bill, named by CustomerName. TransId 1 is a sale, 2 a return.
+-- CustomerCode 0, or none (given as empty), is a walk-in bill, named by CustomerName. TransId 1 is a sale, 2 a return.
 CREATE TABLE BillHeader (
     StoreCode integer NOT NULL,
     TransactionSeries text NOT NULL,
     TransactionNumber integer NOT NULL,
     TransactionDate date NOT NULL,
-    CustomerCode integer NOT NULL DEFAULT 0,
+    CustomerCode integer DEFAULT 0,
     CustomerName text NOT NULL DEFAULT '',
     AdditionalInformation text NOT NULL DEFAULT '',
     TransId integer NOT NULL DEFAULT 1,
@@ -99,7 +99,7 @@ CREATE FUNCTION ssp_BillCopyHeader4Print("BDate" timestamp, "BSeries" text, "BNu
 RETURNS text LANGUAGE sql STABLE AS $$
     SELECT COALESCE((
         SELECT xmlelement(name "BillInfo", xmlelement(name "BillHeader", xmlattributes(
-            h.CustomerCode AS "CustomerCode", h.CustomerName AS "CustomerName",
+            COALESCE(h.CustomerCode::text, '') AS "CustomerCode", h.CustomerName AS "CustomerName",
             h.AdditionalInformation AS "AdditionalInformation", COALESCE(s.CityName, '') AS "StoreCity",
             h.TransId AS "TransId", h.ROD AS "ROD", h.BillAmount AS "BillAmount",
             h.DiscountAmount AS "DiscountAmount", h.DiscountPercentage AS "DiscountPercentage")))::text

@@ -33,12 +33,18 @@ Public Class BriberoTests
 
     <Fact>
     Public Sub PrintsWalkInBillWithHeadersNameAndNoAddress()
-        AddBill(1, 102, customerName:="Walk-in Buyer", billAmount:=105)
-        AddLine(1, 102, 1, True, "Capo", 100, 5, "A")
+        ' Bill 102 has customer code 0; bill 105 has none, so its header gives an empty code.
+        For Each number As Integer In {102, 105}
+            AddBill(1, number, customerName:="Walk-in Buyer", billAmount:=105)
+            AddLine(1, number, 1, True, "Capo", 100, 5, "A")
+        Next
+        Execute("UPDATE BillHeader SET CustomerCode = NULL WHERE StoreCode = @p0 AND TransactionNumber = @p1", 1, 105)
 
-        Dim lines() As String = Export(Print(1, 102))
+        For Each number As Integer In {102, 105}
+            Dim lines() As String = Export(Print(1, number))
 
-        Assert.Equal({"Walk-in Buyer", "", "", ""}, lines.SkipWhile(Function(line) line <> "Walk-in Buyer").Take(4))
+            Assert.Equal({"Walk-in Buyer", "", "", ""}, lines.SkipWhile(Function(line) line <> "Walk-in Buyer").Take(4))
+        Next
     End Sub
 
     <Fact>

@@ -203,7 +203,7 @@ Public Class Bribero
             Dim customerCode As String = billNode.Attributes("CustomerCode").Value
             ' Customer details are fetched only for a non-empty, non-zero customer code. Otherwise
             ' the name stored on the bill header is printed and the address lines are left blank.
-            If customerCode <> "" And customerCode <> 0 And customerCode IsNot Nothing Then
+            If customerCode <> "" AndAlso customerCode <> 0 AndAlso customerCode IsNot Nothing Then
                 custDetailsXml = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", customerCode)
                 If custDetailsXml.Contains("<CustomerDetails>") Then
                     custDetailsObj = New XmlDocument
@@ -300,7 +300,7 @@ Public Class Bribero
             If billNode.Attributes.GetNamedItem("StoreCity") IsNot Nothing Then
                 temp1 = billNode.Attributes("StoreCity").Value
             End If
-            If customerCode <> 0 Then
+            If customerCode <> "" AndAlso customerCode <> 0 Then
                 BillObj.cellCustomerName.Text = custNode.Attributes("CustomerName").Value
                 BillObj.cellCustAddress1.Text = Left(custNode.Attributes("CAAddress1").Value, 46)
                 BillObj.cellCustAddress2.Text = Left(custNode.Attributes("CAAddress2").Value, 46)
