@@ -12,8 +12,8 @@ Partial Public Class RBill4Bribero
         Try
             ' Val reads only the leading number and gives 0 for empty or non-numeric text, so
             ' "0.00" and text like "abc" are blanked, while "12abc" prints unchanged.
-            If Val(CType(cellRate, DevExpress.XtraReports.UI.XRControl).Text) = 0 Then
-                CType(cellRate, DevExpress.XtraReports.UI.XRControl).Text = ""
+            If Val(cellRate.Text) = 0 Then
+                cellRate.Text = ""
             End If
         Catch ex As Exception
         End Try
@@ -22,8 +22,8 @@ Partial Public Class RBill4Bribero
     Private Sub cellAmount_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles cellAmount.PrintOnPage
         Try
             ' Same zero test as the rate cell; a zero amount prints blank.
-            If Val(CType(cellAmount, DevExpress.XtraReports.UI.XRControl).Text) = 0 Then
-                CType(cellAmount, DevExpress.XtraReports.UI.XRControl).Text = ""
+            If Val(cellAmount.Text) = 0 Then
+                cellAmount.Text = ""
             End If
         Catch ex As Exception
         End Try
@@ -33,8 +33,8 @@ Partial Public Class RBill4Bribero
         Try
             ' Any period qualifies, so "3." or "1.2.3" also align right; other text keeps its
             ' designed alignment.
-            If CType(cellNo, DevExpress.XtraReports.UI.XRControl).Text.Contains(".") = True Then
-                CType(cellNo, DevExpress.XtraReports.UI.XRControl).TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+            If cellNo.Text.Contains(".") = True Then
+                cellNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
             End If
         Catch ex As Exception
         End Try
