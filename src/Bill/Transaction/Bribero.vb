@@ -137,7 +137,6 @@ Public Class Bribero
         Dim dv As DataRow
         Dim ds As DataSet
         Dim billNode As XmlNode
-        Dim formatDetailsXML As String
         Dim ItemCount As Double
         Dim i As Integer
         Dim temp As String
@@ -215,10 +214,9 @@ Public Class Bribero
 
             End If
 
-            formatDetailsXML = billCopyDetailXML
-            Dim custTextReader As New System.IO.StringReader(formatDetailsXML)
+            Dim detailTextReader As New System.IO.StringReader(billCopyDetailXML)
             ds = New DataSet("Products")
-            ds.ReadXml(custTextReader)
+            ds.ReadXml(detailTextReader)
 
 
             ' This counts every row, sub-lines included, so each one uses a line of the 17-line
