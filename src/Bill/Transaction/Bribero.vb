@@ -541,8 +541,6 @@ Public Class Bribero
                     Case Else
                         Dim row As New XRTableRow
                         row.Height = 25
-                        row = New XRTableRow
-                        row.Height = 25
                         Dim cell As New XRTableCell
                         cell.Text = dv("TaxSymbol") & dv("TaxDesc")
                         cell.Width = 85
