@@ -139,8 +139,8 @@ Public Class Bribero
         Dim billNode As XmlNode
         Dim ItemCount As Double
         Dim i As Integer
-        Dim temp As String
-        Dim temp1 As String
+        Dim storeName As String
+        Dim storeCity As String
         Dim StoreDetailsNode As XmlNode
         Dim StoreDetailsObj As XmlDocument
         Dim StoreDetailsXml As String
@@ -257,9 +257,9 @@ Public Class Bribero
             Dim NumberSeries As New NumberSeries("SeriesName = '" & If(Print_TransactionSeries, String.Empty).Replace("'", "''") & "'", Con)
             ' The brand name is preferred, and the store name is used when no brand name is set.
             If StoreDetailsNode.Attributes("StoreBrandName").Value <> "" Then
-                temp = StoreDetailsNode.Attributes("StoreBrandName").Value
+                storeName = StoreDetailsNode.Attributes("StoreBrandName").Value
             Else
-                temp = StoreDetailsNode.Attributes("StoreName").Value
+                storeName = StoreDetailsNode.Attributes("StoreName").Value
             End If
             BillObj.picLeft.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con) & "/BRIBERO2.jpg"
             BillObj.picMiddle.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con) & "/Music Square Logo1.jpg"
@@ -268,7 +268,7 @@ Public Class Bribero
             ' shown. The two adjustments must change together.
             BillObj.rowTotalSummary.Height = BillObj.rowTotalSummary.Height - 25
             BillObj.cellRemarks.Text = "Remarks:- " & billNode.Attributes("AdditionalInformation").Value
-            BillObj.cellStoreBrandName.Text = temp
+            BillObj.cellStoreBrandName.Text = storeName
             ' Address lines are cut to 46 characters.
             BillObj.cellStoreAddress1.Text = Left(StoreDetailsNode.Attributes("Address1").Value & ", " & StoreDetailsNode.Attributes("Address2").Value, 46)
             BillObj.cellStoreAddress2.Text = Left(StoreDetailsNode.Attributes("Address3").Value & ", " & StoreDetailsNode.Attributes("CityName").Value & " - " & StoreDetailsNode.Attributes("Pincode").Value, 46)
@@ -293,10 +293,10 @@ Public Class Bribero
                 BillObj.cellTitle.Text = BillObj.cellTitle.Text.Replace("Credit", "Cash")
             End If
 
-            ' temp1 stays Nothing when the header has no StoreCity. Joined with &, it then adds
+            ' storeCity stays Nothing when the header has no StoreCity. Joined with &, it then adds
             ' nothing to the signatory and jurisdiction lines.
             If billNode.Attributes.GetNamedItem("StoreCity") IsNot Nothing Then
-                temp1 = billNode.Attributes("StoreCity").Value
+                storeCity = billNode.Attributes("StoreCity").Value
             End If
             If customerCode <> "" AndAlso customerCode <> 0 Then
                 BillObj.cellCustomerName.Text = custNode.Attributes("CustomerName").Value
@@ -624,18 +624,18 @@ Public Class Bribero
             BillObj.lblFooter2.Text &= "2, In case goods are returned with authorisation, such goods will be taken back only if they have not been removed from the original packing" & vbCrLf
             BillObj.lblFooter2.Text &= "3, Bill along with waranty card is required for servicing" & vbCrLf
             BillObj.lblFooter2.Text &= "4, Terms & conditions of waranty or as per waranty card" & vbCrLf
-            Dim lblTempAuth As String
-            lblTempAuth = String.Concat(" for Bribero Music House - ", temp1)
+            Dim signatoryFirm As String
+            signatoryFirm = String.Concat(" for Bribero Music House - ", storeCity)
 
             ' The padding pushes the company name to the right-hand end of the "Declaration" line
             ' within the label.
-            BillObj.lblDecl.Text = String.Concat("Declaration", lblTempAuth.PadLeft(182), vbCrLf)
+            BillObj.lblDecl.Text = String.Concat("Declaration", signatoryFirm.PadLeft(182), vbCrLf)
             BillObj.lblDecl.Text &= "We declare that this invoice shows the actual price of the "
             BillObj.lblDecl.Text &= vbCrLf & "goods described and that all particulars are true and correct"
             ' The padding right-aligns the signatory line under the declaration.
             BillObj.lblDecl.Text &= vbCrLf & "Authorised Signatory".PadLeft(209)
 
-            BillObj.lblJur.Text = "SUBJECT TO " & temp1 & " JURISDICTION"
+            BillObj.lblJur.Text = "SUBJECT TO " & storeCity & " JURISDICTION"
             BillObj.lblRegdOffice.Text = "Regd Office : "
             BillObj.lblRegdOffice.Text &= "Bribero music House, 1st Floor, Example Plaza, Sample Road, Example City 000000 Ph : +00 000 0000000, Fax : +00 000 0000000"
             BillObj.lblRegdOffice.TextAlignment = TextAlignment.MiddleCenter
